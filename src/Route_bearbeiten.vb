@@ -25,6 +25,7 @@ Public Class Route_bearbeiten
     txt_circ.Text = actual_circ.circulation
     txt_line.Text = actual_circ.line
     txt_visibleline.Text = actual_circ.visibleline
+    cb_service_drive.Checked = actual_circ.servicedrive
     comb_destination.Text = actual_circ.destination.targetcode & "-" & actual_circ.destination.destination_intern
     Try
       ' When nextCirc is Nothing, reading its members throws. The exception is swallowed and the
@@ -156,6 +157,10 @@ Public Class Route_bearbeiten
       actual_circ.servicedrive = cb_service_drive.Checked
       actual_circ.way = lv2listlinestation(lv_stops)
     End If
+    Me.Close()
+  End Sub
+
+  Private Sub cmd_abort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_abort.Click
     Me.Close()
   End Sub
 

@@ -80,6 +80,10 @@ Public Class Schicht_bearbeiten
         Me.Close()
     End Sub
 
+    Private Sub cmd_abort_Click(sender As System.Object, e As System.EventArgs) Handles cmd_abort.Click
+        Me.Close()
+    End Sub
+
     Private Sub cmd_add_station_Click(sender As System.Object, e As System.EventArgs) Handles cmd_add_duty.Click
         ' Placeholder row in the same three-column, H:M:S shape that the parsers expect.
         Dim tmp As ListViewItem = Me.lv_dutys.Items.Add("000")

@@ -1,0 +1,14 @@
+''' <summary>
+''' A shift: the duties a driver works through, in order.
+''' </summary>
+Public Class DutyShip
+    Public id As String
+    Public dutys As List(Of Duty)
+    Private enterprise As Enterprise
+
+    Public Sub New(id As String, dutys As List(Of Duty), enterprise As Enterprise)
+        Me.id = id
+        Me.dutys = dutys
+        Me.enterprise = enterprise
+    End Sub
+End Class
