@@ -23,6 +23,11 @@ Partial Class MainForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txt_enterprise = New System.Windows.Forms.TextBox()
+        Me.cmd_save = New System.Windows.Forms.Button()
+        Me.cmd_load = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lb_stations = New System.Windows.Forms.ListBox()
         Me.cmd_add_station = New System.Windows.Forms.Button()
@@ -40,6 +45,7 @@ Partial Class MainForm
         Me.cmd_add_dutyship = New System.Windows.Forms.Button()
         Me.cmd_edit_dutyship = New System.Windows.Forms.Button()
         Me.TableLayoutPanel1.SuspendLayout()
+        Me.FlowLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
         '
         'TableLayoutPanel1
@@ -66,14 +72,14 @@ Partial Class MainForm
         Me.TableLayoutPanel1.Controls.Add(Me.cmd_add_dutyship, 3, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.cmd_edit_dutyship, 3, 3)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 29)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.RowCount = 4
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle())
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(784, 411)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(784, 382)
         Me.TableLayoutPanel1.TabIndex = 0
         '
         'Label1
@@ -240,17 +246,69 @@ Partial Class MainForm
         Me.cmd_edit_dutyship.Text = "bearbeiten"
         Me.cmd_edit_dutyship.UseVisualStyleBackColor = True
         '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.AutoSize = True
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label5)
+        Me.FlowLayoutPanel1.Controls.Add(Me.txt_enterprise)
+        Me.FlowLayoutPanel1.Controls.Add(Me.cmd_save)
+        Me.FlowLayoutPanel1.Controls.Add(Me.cmd_load)
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.FlowLayoutPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(784, 29)
+        Me.FlowLayoutPanel1.TabIndex = 17
+        '
+        'Label5
+        '
+        Me.Label5.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(3, 8)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(74, 13)
+        Me.Label5.TabIndex = 0
+        Me.Label5.Text = "Unternehmen:"
+        '
+        'txt_enterprise
+        '
+        Me.txt_enterprise.Location = New System.Drawing.Point(83, 4)
+        Me.txt_enterprise.Name = "txt_enterprise"
+        Me.txt_enterprise.Size = New System.Drawing.Size(200, 20)
+        Me.txt_enterprise.TabIndex = 1
+        '
+        'cmd_save
+        '
+        Me.cmd_save.Location = New System.Drawing.Point(289, 3)
+        Me.cmd_save.Name = "cmd_save"
+        Me.cmd_save.Size = New System.Drawing.Size(75, 23)
+        Me.cmd_save.TabIndex = 2
+        Me.cmd_save.Text = "Speichern"
+        Me.cmd_save.UseVisualStyleBackColor = True
+        '
+        'cmd_load
+        '
+        Me.cmd_load.Location = New System.Drawing.Point(370, 3)
+        Me.cmd_load.Name = "cmd_load"
+        Me.cmd_load.Size = New System.Drawing.Size(75, 23)
+        Me.cmd_load.TabIndex = 3
+        Me.cmd_load.Text = "Laden"
+        Me.cmd_load.UseVisualStyleBackColor = True
+        '
         'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 411)
         Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
         Me.Name = "MainForm"
         Me.Text = "Unternehmen bearbeiten"
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.FlowLayoutPanel1.PerformLayout()
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
@@ -270,4 +328,9 @@ Partial Class MainForm
     Friend WithEvents lb_dutyships As System.Windows.Forms.ListBox
     Friend WithEvents cmd_add_dutyship As System.Windows.Forms.Button
     Friend WithEvents cmd_edit_dutyship As System.Windows.Forms.Button
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txt_enterprise As System.Windows.Forms.TextBox
+    Friend WithEvents cmd_save As System.Windows.Forms.Button
+    Friend WithEvents cmd_load As System.Windows.Forms.Button
 End Class

@@ -5,6 +5,8 @@ Imports ELROREX.Drucker.Backend
 ''' </summary>
 Public Class MainForm
     Public enterprise As New Enterprise
+    ' The repository: a folder beside the program with one file <name>.xml for each enterprise.
+    Private ReadOnly repository As String = Path.Combine(Application.StartupPath, "Repository")
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         refresh_lists()
@@ -67,5 +69,26 @@ Public Class MainForm
 
     Private Sub cmd_edit_dutyship_Click(sender As Object, e As EventArgs) Handles cmd_edit_dutyship.Click
         If lb_dutyships.SelectedIndex >= 0 Then open_dialog(New Schicht_bearbeiten(enterprise.dutyShips(lb_dutyships.SelectedIndex), Me))
+    End Sub
+
+    Private Sub cmd_save_Click(sender As Object, e As EventArgs) Handles cmd_save.Click
+        Directory.CreateDirectory(repository)
+        enterprise.save(Path.Combine(repository, txt_enterprise.Text & ".xml"))
+    End Sub
+
+    Private Sub cmd_load_Click(sender As Object, e As EventArgs) Handles cmd_load.Click
+        Dim names As New List(Of String)
+        If Directory.Exists(repository) Then
+            For Each file As String In Directory.GetFiles(repository, "*.xml")
+                names.Add(Path.GetFileNameWithoutExtension(file))
+            Next
+            names.Sort()
+        End If
+        Dim chosen As String = New Unternehmen_laden(names).getInput()
+        ' "" after Abbrechen and Nothing with no selection both keep the enterprise as it is.
+        If String.IsNullOrEmpty(chosen) Then Return
+        enterprise = Backend.Enterprise.load(Path.Combine(repository, chosen & ".xml"))
+        txt_enterprise.Text = chosen
+        refresh_lists()
     End Sub
 End Class
