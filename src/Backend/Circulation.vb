@@ -11,7 +11,6 @@ Public Class Circulation
     Public nextCirc As Circulation
     Public departdifference As Integer
     Public visibleline As String
-    Private enterprise As Enterprise
 
     Public Sub New()
     End Sub
@@ -25,6 +24,5 @@ Public Class Circulation
         Me.nextCirc = nextCirc
         Me.departdifference = departdifference
         Me.visibleline = visibleline
-        Me.enterprise = enterprise
     End Sub
 End Class

@@ -4,11 +4,9 @@
 Public Class DutyShip
     Public id As String
     Public dutys As List(Of Duty)
-    Private enterprise As Enterprise
 
     Public Sub New(id As String, dutys As List(Of Duty), enterprise As Enterprise)
         Me.id = id
         Me.dutys = dutys
-        Me.enterprise = enterprise
     End Sub
 End Class

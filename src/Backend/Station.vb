@@ -8,13 +8,11 @@ Public Class Station
     Public paymentarea As Integer
     ' The names the stop has inside OMSI, only ever listed by the editor.
     Public omsiinternal As New List(Of String)
-    Private enterprise As Enterprise
 
     Public Sub New(city As String, station As String, mainstation As Boolean, paymentarea As Integer, enterprise As Enterprise)
         Me.city = city
         Me.station = station
         Me.mainstation = mainstation
         Me.paymentarea = paymentarea
-        Me.enterprise = enterprise
     End Sub
 End Class
