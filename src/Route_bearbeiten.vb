@@ -35,8 +35,9 @@ Public Class Route_bearbeiten
     End Try
     lv_stops.Items.Clear()
     For Each [stop] As linestation In actual_circ.way
-      With lv_stops.Items.Add([stop].station.city)
-        .SubItems.Add([stop].station.station)
+      ' A stop without a station is listed with empty town and name, so saving keeps it.
+      With lv_stops.Items.Add([stop].station?.city)
+        .SubItems.Add([stop].station?.station)
         .SubItems.Add([stop].difference)
         .SubItems.Add([stop].busstieg)
       End With
@@ -257,10 +258,11 @@ Public Class Route_bearbeiten
 
   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
     Dim index As Integer
-    For Each i As ListViewItem In lv_stops.SelectedItems
+    ' Bottom row first, so a row does not move back into the place of the row below it.
+    For Each i As ListViewItem In lv_stops.SelectedItems.Cast(Of ListViewItem).Reverse().ToList()
       index = lv_stops.Items.IndexOf(i)
-      ' The last row cannot move further down.
-      If index < lv_stops.Items.Count - 1 Then
+      ' The last row cannot move further down, nor can a row whose selected row below stayed.
+      If index < lv_stops.Items.Count - 1 AndAlso Not lv_stops.Items(index + 1).Selected Then
         lv_stops.Items.RemoveAt(index)
         lv_stops.Items.Insert(index + 1, i)
       End If

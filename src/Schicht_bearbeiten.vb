@@ -17,11 +17,11 @@ Public Class Schicht_bearbeiten
         Me.txt_duty_id.Text = actual_dutyship.id
         lv_dutys.Items.Clear()
         For Each tmp As Duty In actual_dutyship.dutys
-            ' A duty that throws here is left out of the list, and saving rebuilds dutys from the
-            ' list alone.
+            ' Saving rebuilds dutys from the list alone, so a duty without a route is listed too,
+            ' with empty line and route.
             Try
-                Dim tmp_lv As ListViewItem = Me.lv_dutys.Items.Add(tmp.circ.line)
-                tmp_lv.SubItems.Add(tmp.circ.circulation)
+                Dim tmp_lv As ListViewItem = Me.lv_dutys.Items.Add(tmp.circ?.line)
+                tmp_lv.SubItems.Add(tmp.circ?.circulation)
                 ' Stored unpadded as H:M:S, e.g. 7:5:0. lv2listduty and the selection handler
                 ' split on ":" and need all three parts.
                 tmp_lv.SubItems.Add(tmp.depart.Hour & ":" & tmp.depart.Minute & ":" & tmp.depart.Second)
@@ -170,7 +170,8 @@ Public Class Schicht_bearbeiten
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        For Each tmp As ListViewItem In Me.lv_dutys.SelectedItems
+        ' Bottom row first, so a row does not move back into the place of the row below it.
+        For Each tmp As ListViewItem In Me.lv_dutys.SelectedItems.Cast(Of ListViewItem).Reverse().ToList()
             Dim index As Integer = Me.lv_dutys.Items.IndexOf(tmp)
             If index = Me.lv_dutys.Items.Count - 1 Then Exit For
             Me.lv_dutys.Items.RemoveAt(index)

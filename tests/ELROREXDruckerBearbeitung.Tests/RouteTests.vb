@@ -62,3 +62,40 @@ Public Class RouteTests
         Assert.Same(hbf, route.destination)
     End Sub
 End Class
+
+Public Class RouteStopListTests
+
+    <Fact>
+    Sub Zwei_benachbarte_Haltestellen_nach_unten_schieben()
+        Dim main = newMain()
+        inDialog(Of Route_bearbeiten)(main.cmd_add_circulation,
+            Sub(d)
+                For Each busstieg In {"A", "B", "C"}
+                    d.cmd_add_station.PerformClick()
+                    d.lv_stops.Items(d.lv_stops.Items.Count - 1).SubItems(3).Text = busstieg
+                Next
+                d.lv_stops.Items(0).Selected = True
+                d.lv_stops.Items(1).Selected = True
+                d.Button1.PerformClick()
+                Assert.Equal({"C", "A", "B"}, d.lv_stops.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text))
+                d.Button1.PerformClick()
+                Assert.Equal({"C", "A", "B"}, d.lv_stops.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text))
+                d.cmd_abort.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub Haltestelle_ohne_Station_bleibt_beim_Speichern_erhalten()
+        Dim main = newMain()
+        Dim hbf As New Destination(7, "Hbf", "", "", "", False, main.enterprise)
+        main.enterprise.destinations.Add(hbf)
+        Dim route As New Circulation("12", "1", New List(Of linestation), False, hbf, Nothing, 0, "12", main.enterprise)
+        route.way.Add(New linestation(Nothing, 4, "B", route))
+        main.enterprise.circulations.Add(route)
+        main.refresh_lists()
+        main.lb_circulations.SelectedIndex = 0
+        inDialog(Of Route_bearbeiten)(main.cmd_edit_circulation, Sub(d) d.cmd_speichern.PerformClick())
+        Assert.Equal("B", route.way.Single().busstieg)
+        Assert.Equal(4, route.way(0).difference)
+    End Sub
+End Class

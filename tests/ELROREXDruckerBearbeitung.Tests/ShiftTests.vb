@@ -42,3 +42,35 @@ Public Class ShiftTests
         Assert.Equal(New TimeSpan(7, 5, 0), shift.dutys(0).depart.TimeOfDay)
     End Sub
 End Class
+
+Public Class ShiftListTests
+
+    <Fact>
+    Sub Zwei_benachbarte_Aufgaben_nach_unten_schieben()
+        Dim main = newMain()
+        inDialog(Of Schicht_bearbeiten)(main.cmd_add_dutyship,
+            Sub(d)
+                For Each time In {"1:0:0", "2:0:0", "3:0:0"}
+                    d.cmd_add_duty.PerformClick()
+                    d.lv_dutys.Items(d.lv_dutys.Items.Count - 1).SubItems(2).Text = time
+                Next
+                d.lv_dutys.Items(0).Selected = True
+                d.lv_dutys.Items(1).Selected = True
+                d.Button1.PerformClick()
+                Assert.Equal({"3:0:0", "1:0:0", "2:0:0"}, d.lv_dutys.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
+                d.cmd_abort.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub Aufgabe_ohne_Route_bleibt_beim_Speichern_erhalten()
+        Dim main = newMain()
+        Dim shift As New DutyShip("S1", New List(Of Duty), main.enterprise)
+        shift.dutys.Add(New Duty(Nothing, Today.AddHours(7), shift))
+        main.enterprise.dutyShips.Add(shift)
+        main.refresh_lists()
+        main.lb_dutyships.SelectedIndex = 0
+        inDialog(Of Schicht_bearbeiten)(main.cmd_edit_dutyship, Sub(d) d.cmd_speichern.PerformClick())
+        Assert.Equal(New TimeSpan(7, 0, 0), shift.dutys.Single().depart.TimeOfDay)
+    End Sub
+End Class
