@@ -84,7 +84,7 @@ Public Class Schicht_bearbeiten
         Me.Close()
     End Sub
 
-    Private Sub cmd_add_station_Click(sender As System.Object, e As System.EventArgs) Handles cmd_add_duty.Click
+    Private Sub cmd_add_duty_Click(sender As System.Object, e As System.EventArgs) Handles cmd_add_duty.Click
         ' Placeholder row in the same three-column, H:M:S shape that the parsers expect.
         Dim tmp As ListViewItem = Me.lv_dutys.Items.Add("000")
         tmp.SubItems.Add("00")
@@ -137,7 +137,7 @@ Public Class Schicht_bearbeiten
         End Try
     End Sub
 
-    Private Sub lv_stops_DoubleClick(sender As Object, e As EventArgs) Handles lv_dutys.SelectedIndexChanged
+    Private Sub lv_dutys_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lv_dutys.SelectedIndexChanged
         If Me.lv_dutys.SelectedItems.Count > 0 Then
             refresh_data = True
             Me.GroupBox1.Text = "Aufgaben bearbeiten"
@@ -150,7 +150,7 @@ Public Class Schicht_bearbeiten
 
     End Sub
 
-    Private Sub cmd_remove_station_Click(sender As System.Object, e As System.EventArgs) Handles cmd_remove_duty.Click
+    Private Sub cmd_remove_duty_Click(sender As System.Object, e As System.EventArgs) Handles cmd_remove_duty.Click
         For Each tmp As ListViewItem In Me.lv_dutys.SelectedItems
             tmp.Remove()
         Next
