@@ -56,7 +56,7 @@ Partial Class Route_bearbeiten
     Me.cmd_add_station = New System.Windows.Forms.Button
     Me.cmd_remove_station = New System.Windows.Forms.Button
     Me.cmd_higher = New System.Windows.Forms.Button
-    Me.Button1 = New System.Windows.Forms.Button
+    Me.cmd_lower = New System.Windows.Forms.Button
     Me.cb_service_drive = New System.Windows.Forms.CheckBox
     Me.comb_destination = New System.Windows.Forms.ComboBox
     Me.comb_next_drive = New System.Windows.Forms.ComboBox
@@ -308,7 +308,7 @@ Partial Class Route_bearbeiten
     Me.TableLayoutPanel4.Controls.Add(Me.cmd_add_station, 0, 0)
     Me.TableLayoutPanel4.Controls.Add(Me.cmd_remove_station, 0, 4)
     Me.TableLayoutPanel4.Controls.Add(Me.cmd_higher, 0, 1)
-    Me.TableLayoutPanel4.Controls.Add(Me.Button1, 0, 3)
+    Me.TableLayoutPanel4.Controls.Add(Me.cmd_lower, 0, 3)
     Me.TableLayoutPanel4.Dock = System.Windows.Forms.DockStyle.Fill
     Me.TableLayoutPanel4.Location = New System.Drawing.Point(348, 3)
     Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
@@ -466,14 +466,14 @@ Partial Class Route_bearbeiten
     Me.cmd_higher.Text = "/\"
     Me.cmd_higher.UseVisualStyleBackColor = True
     '
-    'Button1
+    'cmd_lower
     '
-    Me.Button1.Location = New System.Drawing.Point(3, 212)
-    Me.Button1.Name = "Button1"
-    Me.Button1.Size = New System.Drawing.Size(27, 20)
-    Me.Button1.TabIndex = 3
-    Me.Button1.Text = "\/"
-    Me.Button1.UseVisualStyleBackColor = True
+    Me.cmd_lower.Location = New System.Drawing.Point(3, 212)
+    Me.cmd_lower.Name = "cmd_lower"
+    Me.cmd_lower.Size = New System.Drawing.Size(27, 20)
+    Me.cmd_lower.TabIndex = 3
+    Me.cmd_lower.Text = "\/"
+    Me.cmd_lower.UseVisualStyleBackColor = True
     '
     'cb_service_drive
     '
@@ -558,7 +558,7 @@ Partial Class Route_bearbeiten
   Friend WithEvents cmd_add_station As System.Windows.Forms.Button
   Friend WithEvents cmd_remove_station As System.Windows.Forms.Button
   Friend WithEvents cmd_higher As System.Windows.Forms.Button
-  Friend WithEvents Button1 As System.Windows.Forms.Button
+  Friend WithEvents cmd_lower As System.Windows.Forms.Button
   Friend WithEvents comb_destination As System.Windows.Forms.ComboBox
   Friend WithEvents Label7 As System.Windows.Forms.Label
   Friend WithEvents comb_next_drive As System.Windows.Forms.ComboBox

@@ -256,7 +256,7 @@ Public Class Route_bearbeiten
     Next
   End Sub
 
-  Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+  Private Sub cmd_lower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_lower.Click
     Dim index As Integer
     ' Bottom row first, so a row does not move back into the place of the row below it.
     For Each i As ListViewItem In lv_stops.SelectedItems.Cast(Of ListViewItem).Reverse().ToList()

@@ -45,7 +45,7 @@ Partial Class Schicht_bearbeiten
         Me.cmd_add_duty = New System.Windows.Forms.Button()
         Me.cmd_remove_duty = New System.Windows.Forms.Button()
         Me.cmd_higher = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmd_lower = New System.Windows.Forms.Button()
         Me.txt_duty_id = New System.Windows.Forms.TextBox()
         Me.lbl_starthst = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -177,7 +177,7 @@ Partial Class Schicht_bearbeiten
         Me.TableLayoutPanel4.Controls.Add(Me.cmd_add_duty, 0, 0)
         Me.TableLayoutPanel4.Controls.Add(Me.cmd_remove_duty, 0, 4)
         Me.TableLayoutPanel4.Controls.Add(Me.cmd_higher, 0, 1)
-        Me.TableLayoutPanel4.Controls.Add(Me.Button1, 0, 3)
+        Me.TableLayoutPanel4.Controls.Add(Me.cmd_lower, 0, 3)
         Me.TableLayoutPanel4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel4.Location = New System.Drawing.Point(219, 3)
         Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
@@ -338,14 +338,14 @@ Partial Class Schicht_bearbeiten
         Me.cmd_higher.Text = "/\"
         Me.cmd_higher.UseVisualStyleBackColor = True
         '
-        'Button1
+        'cmd_lower
         '
-        Me.Button1.Location = New System.Drawing.Point(3, 233)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(27, 20)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "\/"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmd_lower.Location = New System.Drawing.Point(3, 233)
+        Me.cmd_lower.Name = "cmd_lower"
+        Me.cmd_lower.Size = New System.Drawing.Size(27, 20)
+        Me.cmd_lower.TabIndex = 3
+        Me.cmd_lower.Text = "\/"
+        Me.cmd_lower.UseVisualStyleBackColor = True
         '
         'txt_duty_id
         '
@@ -432,7 +432,7 @@ Partial Class Schicht_bearbeiten
     Friend WithEvents cmd_add_duty As System.Windows.Forms.Button
     Friend WithEvents cmd_remove_duty As System.Windows.Forms.Button
     Friend WithEvents cmd_higher As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmd_lower As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label8 As System.Windows.Forms.Label

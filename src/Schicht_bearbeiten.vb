@@ -169,7 +169,7 @@ Public Class Schicht_bearbeiten
         Next
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub cmd_lower_Click(sender As Object, e As EventArgs) Handles cmd_lower.Click
         ' Bottom row first, so a row does not move back into the place of the row below it.
         For Each tmp As ListViewItem In Me.lv_dutys.SelectedItems.Cast(Of ListViewItem).Reverse().ToList()
             Dim index As Integer = Me.lv_dutys.Items.IndexOf(tmp)

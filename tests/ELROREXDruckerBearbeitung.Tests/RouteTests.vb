@@ -76,9 +76,9 @@ Public Class RouteStopListTests
                 Next
                 d.lv_stops.Items(0).Selected = True
                 d.lv_stops.Items(1).Selected = True
-                d.Button1.PerformClick()
+                d.cmd_lower.PerformClick()
                 Assert.Equal({"C", "A", "B"}, d.lv_stops.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text))
-                d.Button1.PerformClick()
+                d.cmd_lower.PerformClick()
                 Assert.Equal({"C", "A", "B"}, d.lv_stops.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text))
                 d.cmd_abort.PerformClick()
             End Sub)

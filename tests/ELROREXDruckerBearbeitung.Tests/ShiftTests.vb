@@ -56,7 +56,7 @@ Public Class ShiftListTests
                 Next
                 d.lv_dutys.Items(0).Selected = True
                 d.lv_dutys.Items(1).Selected = True
-                d.Button1.PerformClick()
+                d.cmd_lower.PerformClick()
                 Assert.Equal({"3:0:0", "1:0:0", "2:0:0"}, d.lv_dutys.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
                 d.cmd_abort.PerformClick()
             End Sub)
