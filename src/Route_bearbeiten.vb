@@ -194,7 +194,7 @@ Public Class Route_bearbeiten
   ''' exactly match an entry in their lists. cmb_city.TextChanged is also handled by
   ''' cmb_city_TextChanged.
   ''' </summary>
-  Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_city.TextChanged, _
+  Private Sub editors_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_city.TextChanged, _
                                                                                           cmb_stations.TextChanged, _
                                                                                           nud_time_distance.ValueChanged, _
                                                                                           txt_busstieg.TextChanged

@@ -100,7 +100,7 @@ Public Class Schicht_bearbeiten
         End If
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles cmb_line.TextChanged, cmb_circ.TextChanged, DateTimePicker1.ValueChanged
+    Private Sub editors_Changed(sender As Object, e As EventArgs) Handles cmb_line.TextChanged, cmb_circ.TextChanged, DateTimePicker1.ValueChanged
         ' Selecting a row sets the line, route and time controls one after another, and each
         ' change fires this handler. Without the flag, the half-loaded values would be written
         ' back into the selected row.
