@@ -22,57 +22,57 @@ Partial Class Unternehmen_laden
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ListBox1 = New System.Windows.Forms.ListBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.lb_enterprises = New System.Windows.Forms.ListBox()
+        Me.cmd_load = New System.Windows.Forms.Button()
+        Me.cmd_abort = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'ListBox1
+        'lb_enterprises
         '
-        Me.ListBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.lb_enterprises.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.ListBox1.FormattingEnabled = True
-        Me.ListBox1.Location = New System.Drawing.Point(12, 12)
-        Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(120, 238)
-        Me.ListBox1.TabIndex = 0
+        Me.lb_enterprises.FormattingEnabled = True
+        Me.lb_enterprises.Location = New System.Drawing.Point(12, 12)
+        Me.lb_enterprises.Name = "lb_enterprises"
+        Me.lb_enterprises.Size = New System.Drawing.Size(120, 238)
+        Me.lb_enterprises.TabIndex = 0
         '
-        'Button1
+        'cmd_load
         '
-        Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button1.Location = New System.Drawing.Point(142, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Laden"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmd_load.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmd_load.Location = New System.Drawing.Point(142, 12)
+        Me.cmd_load.Name = "cmd_load"
+        Me.cmd_load.Size = New System.Drawing.Size(75, 23)
+        Me.cmd_load.TabIndex = 1
+        Me.cmd_load.Text = "Laden"
+        Me.cmd_load.UseVisualStyleBackColor = True
         '
-        'Button2
+        'cmd_abort
         '
-        Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button2.Location = New System.Drawing.Point(142, 227)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Abbrechen"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.cmd_abort.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmd_abort.Location = New System.Drawing.Point(142, 227)
+        Me.cmd_abort.Name = "cmd_abort"
+        Me.cmd_abort.Size = New System.Drawing.Size(75, 23)
+        Me.cmd_abort.TabIndex = 2
+        Me.cmd_abort.Text = "Abbrechen"
+        Me.cmd_abort.UseVisualStyleBackColor = True
         '
         'Unternehmen_laden
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(229, 261)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.ListBox1)
+        Me.Controls.Add(Me.cmd_abort)
+        Me.Controls.Add(Me.cmd_load)
+        Me.Controls.Add(Me.lb_enterprises)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "Unternehmen_laden"
         Me.Text = "aus Repository laden"
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents lb_enterprises As System.Windows.Forms.ListBox
+    Friend WithEvents cmd_load As System.Windows.Forms.Button
+    Friend WithEvents cmd_abort As System.Windows.Forms.Button
 End Class

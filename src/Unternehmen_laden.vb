@@ -9,7 +9,7 @@ Public Class Unternehmen_laden
 
         ' Anwenderdefinierte Initialisierungen werden nach dem InitializeComponent()-Aufruf hinzugefügt.
         For Each ele As String In allRepos
-            Me.ListBox1.Items.Add(ele)
+            Me.lb_enterprises.Items.Add(ele)
         Next
 
     End Sub
@@ -25,15 +25,15 @@ Public Class Unternehmen_laden
 
     End Function
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub cmd_load_Click(sender As Object, e As EventArgs) Handles cmd_load.Click
 
         ' With no item selected this stores Nothing, not an empty string.
-        entered = Me.ListBox1.SelectedItem
+        entered = Me.lb_enterprises.SelectedItem
         Me.Close()
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub cmd_abort_Click(sender As Object, e As EventArgs) Handles cmd_abort.Click
 
         entered = ""
         Me.Close()

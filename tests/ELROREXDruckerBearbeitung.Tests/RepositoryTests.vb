@@ -82,19 +82,19 @@ Public Class RepositoryTests
             Dim before = other.enterprise
             inDialog(Of Unternehmen_laden)(other.cmd_load,
                 Sub(d)
-                    Assert.Contains(name, d.ListBox1.Items.Cast(Of String))
-                    d.ListBox1.SelectedItem = name
-                    d.Button2.PerformClick()
+                    Assert.Contains(name, d.lb_enterprises.Items.Cast(Of String))
+                    d.lb_enterprises.SelectedItem = name
+                    d.cmd_abort.PerformClick()
                 End Sub)
-            inDialog(Of Unternehmen_laden)(other.cmd_load, Sub(d) d.Button1.PerformClick())
+            inDialog(Of Unternehmen_laden)(other.cmd_load, Sub(d) d.cmd_load.PerformClick())
             Assert.Same(before, other.enterprise)
             Assert.Equal("", other.txt_enterprise.Text)
             Assert.Empty(texts(other.lb_stations))
 
             inDialog(Of Unternehmen_laden)(other.cmd_load,
                 Sub(d)
-                    d.ListBox1.SelectedItem = name
-                    d.Button1.PerformClick()
+                    d.lb_enterprises.SelectedItem = name
+                    d.cmd_load.PerformClick()
                 End Sub)
             Assert.Equal(name, other.txt_enterprise.Text)
             Assert.Equal({"Musterstadt Bahnhof", "Dorf Kirche"}, texts(other.lb_stations))
