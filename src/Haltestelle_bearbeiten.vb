@@ -34,7 +34,7 @@ Public Class Haltestelle_bearbeiten
         Me.Text = "Neue Haltestelle hinzufügen"
     End Sub
 
-    Private Sub cmd_speichern_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_speichern.Click
+    Private Sub cmd_speichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_speichern.Click
         ' Nothing marks the add mode set by the parent-only constructor.
         If actual_station Is Nothing Then
             par.enterprise.stations.Add(New Station(txt_city.Text, txt_station.Text, cb_is_mainstation.Checked, CInt(nud_paymentarea.Value), par.enterprise))
@@ -47,7 +47,6 @@ Public Class Haltestelle_bearbeiten
             actual_station.paymentarea = CInt(nud_paymentarea.Value)
         End If
         Me.Close()
-        Return
     End Sub
 
     ''' <summary>
@@ -55,6 +54,5 @@ Public Class Haltestelle_bearbeiten
     ''' </summary>
     Private Sub cmd_abort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_abort.Click
         Me.Close()
-        Return
     End Sub
 End Class

@@ -42,7 +42,7 @@ Public Class Ziel_bearbeiten
 
     End Sub
 
-    Private Sub cmd_speichern_Click_1(sender As Object, e As EventArgs) Handles cmd_speichern.Click
+    Private Sub cmd_speichern_Click(sender As Object, e As EventArgs) Handles cmd_speichern.Click
         
         '------------------------------------------------------------------------------------------------------
         'When the user selected to add a destination we add the destination to the global destination reverence
