@@ -45,7 +45,7 @@ Public Class Ziel_bearbeiten
     Private Sub cmd_speichern_Click(sender As Object, e As EventArgs) Handles cmd_speichern.Click
         
         '------------------------------------------------------------------------------------------------------
-        'When the user selected to add a destination we add the destination to the global destination reverence
+        'When the user selected to add a destination we add the destination to the global destination reference
         '------------------------------------------------------------------------------------------------------
         If actual_destination Is Nothing Then
             ' The new destination is created and listed only on save, with the parent's enterprise
